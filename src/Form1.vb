@@ -18,19 +18,22 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Showing the form before the read lets it paint while the loop runs, and DoEvents on each
-        ' tagged line keeps it responsive.
+        ' tagged line keeps it responsive. Save stays off until every line is listed, so it cannot
+        ' write back part of the file.
+        Button1.Enabled = False
         Me.Show()
         Me.Cursor = Cursors.WaitCursor
         Dim FileName As String
         Dim Lines() As String
-        ' Collapses the doubled separator that appears when StartupPath already ends in a
-        ' backslash. A missing file makes the reader throw here.
-        FileName = Replace(Application.StartupPath & "\Destinator.inf", "\\", "\")
+        ' Drops the trailing backslash that StartupPath has at a drive root, so the separator is
+        ' not doubled; a leading \\ of a network path stays. A missing file throws here.
+        FileName = Application.StartupPath.TrimEnd("\"c) & "\Destinator.inf"
         ' Default is the system ANSI code page. The save writes with the same encoding, so the
-        ' text returns in the code page it was read in.
-        Dim reader As New StreamReader(FileName, System.Text.Encoding.Default)
+        ' text returns in the code page it was read in. The file is read whole and closed at once,
+        ' so a line that throws in the loop below leaves it neither open nor locked.
+        Dim reader As New StringReader(File.ReadAllText(FileName, System.Text.Encoding.Default))
         ' PictureBox1 is hidden and only holds the sheet that the ::P rectangles are cut from.
-        PictureBox1.Image = New Bitmap(Replace(Application.StartupPath & "\Destinator.png", "\\", "\"))
+        PictureBox1.Image = New Bitmap(Application.StartupPath.TrimEnd("\"c) & "\Destinator.png")
 
         While reader.Peek <> -1
             Dim item As New ListViewItem
@@ -50,7 +53,9 @@ Public Class Form1
                 Dim b As Bitmap
                 b = New Bitmap(r.Width, r.Height, PictureBox1.Image.PixelFormat)
                 Dim g As Graphics = Graphics.FromImage(b)
-                g.DrawImage(CType(New Bitmap(PictureBox1.Image).Clone(r, b.PixelFormat), Bitmap), 0, 0)
+                Using sheet As New Bitmap(PictureBox1.Image), part As Bitmap = sheet.Clone(r, b.PixelFormat)
+                    g.DrawImage(part, 0, 0)
+                End Using
                 ' The frame graphic fills the zoom-in and zoom-out boxes of both previews, so one
                 ' bitmap serves all four. A later ::P line with the same name replaces the image
                 ' in every box it feeds.
@@ -89,8 +94,8 @@ Public Class Form1
                 If Trim(Lines(1)) = "MAINSCREEN_SMS_BTN_01" Then PictureBox16.Image = b
                 If Trim(Lines(1)) = "MAINSCREEN_SMS_BTN_01" Then PictureBox19.Image = b
 
-                ' Only the Graphics is released here; b stays alive because the preview boxes
-                ' display it.
+                ' The sheet copy and the cut are released above and the Graphics here; b stays
+                ' alive because the preview boxes display it.
                 g.Dispose()
             End If
 
@@ -338,9 +343,10 @@ Public Class Form1
         Label8.Left = CInt(PictureBox21.Left + ((PictureBox21.Width / 2) - (Label8.Width / 2)))
         Label8.Top = CInt(PictureBox21.Top + ((PictureBox21.Height / 2) - (Label8.Height / 2)))
 
-        ' The list stays hidden until every line is loaded and the row numbers held in Tag are
-        ' final.
+        ' The list stays hidden, and Save off, until every line is loaded and the row numbers held
+        ' in Tag are final.
         ListView1.Visible = True
+        Button1.Enabled = True
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -352,7 +358,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim FileName As String
         Cursor.Current = Cursors.WaitCursor
-        FileName = Replace(Application.StartupPath & "\Destinator.inf", "\\", "\")
+        FileName = Application.StartupPath.TrimEnd("\"c) & "\Destinator.inf"
         ' False truncates the file instead of appending to it.
         Dim tmp As New StreamWriter(FileName, False, System.Text.Encoding.Default)
         For x As Integer = 0 To ListView1.Items.Count - 1
