@@ -400,8 +400,8 @@ Public Class Form1
         ' e.X is relative to the box and x1 is where the box was grabbed, so the grab point stays
         ' under the cursor. For example, a box at 100 grabbed at x1 = 10 with the mouse now at e.X
         ' = 15 gets Left 105.
-        sender.Left = (sender.Left + CInt(e.X)) - x1
-        sender.Top = (sender.Top + CInt(e.Y)) - y1
+        sender.Left = (sender.Left + e.X) - x1
+        sender.Top = (sender.Top + e.Y) - y1
         ' The row is rebuilt from these four controls, so the same -1000 to 1000 limit applies to
         ' what reaches the file.
         NumericUpDown1.Value = sender.Left
@@ -780,8 +780,8 @@ Public Class Form1
         If e.Button = Windows.Forms.MouseButtons.Left And (x1 <> e.X Or y1 <> e.Y) Then
             ' Same grab-offset arithmetic as PictureBox_MouseMove, applied to the whole preview
             ' instead of one box.
-            Panel1.Left = (Panel1.Left + CInt(e.X)) - x1
-            Panel1.Top = (Panel1.Top + CInt(e.Y)) - y1
+            Panel1.Left = (Panel1.Left + e.X) - x1
+            Panel1.Top = (Panel1.Top + e.Y) - y1
 
         End If
     End Sub
@@ -793,8 +793,8 @@ Public Class Form1
     End Sub
     Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left And (x1 <> e.X Or y1 <> e.Y) Then
-            Panel2.Left = (Panel2.Left + CInt(e.X)) - x1
-            Panel2.Top = (Panel2.Top + CInt(e.Y)) - y1
+            Panel2.Left = (Panel2.Left + e.X) - x1
+            Panel2.Top = (Panel2.Top + e.Y) - y1
 
         End If
     End Sub
