@@ -360,14 +360,14 @@ Public Class Form1
         Cursor.Current = Cursors.WaitCursor
         FileName = Application.StartupPath.TrimEnd("\"c) & "\Destinator.inf"
         ' False truncates the file instead of appending to it.
-        Dim tmp As New StreamWriter(FileName, False, System.Text.Encoding.Default)
+        Dim writer As New StreamWriter(FileName, False, System.Text.Encoding.Default)
         For x As Integer = 0 To ListView1.Items.Count - 1
             ' WriteLine ends every row, including the last one, with the system newline, whatever
             ' line endings the file had before.
-            tmp.WriteLine(ListView1.Items(x).Text)
+            writer.WriteLine(ListView1.Items(x).Text)
         Next
 
-        tmp.Close()
+        writer.Close()
         Cursor.Current = Cursors.Default
     End Sub
 
