@@ -24,7 +24,7 @@ Public Class Form1
         Me.Show()
         Me.Cursor = Cursors.WaitCursor
         Dim FileName As String
-        Dim Lines() As String
+        Dim Fields() As String
         ' Drops the trailing backslash that StartupPath has at a drive root, so the separator is
         ' not doubled; a leading \\ of a network path stays. A missing file throws here.
         FileName = Application.StartupPath.TrimEnd("\"c) & "\Destinator.inf"
@@ -45,11 +45,11 @@ Public Class Form1
             ' with the tag. An indented line, or a tag further along the line, is ignored.
             If InStr(item.Text, "::P,") = 1 Then
                 Application.DoEvents()
-                Lines = Split(item.Text, ",")
+                Fields = Split(item.Text, ",")
                 ' Fields 2 to 5 are the x, y, width and height of the graphic on the sheet. The
                 ' strings convert implicitly, so a non-numeric or missing field throws. Clone also
                 ' throws when the rectangle reaches outside the sheet.
-                Dim r As New Rectangle(Lines(2), Lines(3), Lines(4), Lines(5))
+                Dim r As New Rectangle(Fields(2), Fields(3), Fields(4), Fields(5))
                 Dim b As Bitmap
                 b = New Bitmap(r.Width, r.Height, PictureBox1.Image.PixelFormat)
                 Dim g As Graphics = Graphics.FromImage(b)
@@ -59,40 +59,40 @@ Public Class Form1
                 ' The frame graphic fills the zoom-in and zoom-out boxes of both previews, so one
                 ' bitmap serves all four. A later ::P line with the same name replaces the image
                 ' in every box it feeds.
-                If Trim(Lines(1)) = "Zoom_Button" Then PictureBox12.Image = b
-                If Trim(Lines(1)) = "Zoom_Button" Then PictureBox23.Image = b
-                If Trim(Lines(1)) = "Zoom_Button" Then PictureBox13.Image = b
-                If Trim(Lines(1)) = "Zoom_Button" Then PictureBox22.Image = b
+                If Trim(Fields(1)) = "Zoom_Button" Then PictureBox12.Image = b
+                If Trim(Fields(1)) = "Zoom_Button" Then PictureBox23.Image = b
+                If Trim(Fields(1)) = "Zoom_Button" Then PictureBox13.Image = b
+                If Trim(Fields(1)) = "Zoom_Button" Then PictureBox22.Image = b
 
-                If Trim(Lines(1)) = "Zoom_Plus" Then PictureBox9.Image = b
-                If Trim(Lines(1)) = "Zoom_Plus" Then PictureBox18.Image = b
-                If Trim(Lines(1)) = "Zoom_Minus" Then PictureBox10.Image = b
-                If Trim(Lines(1)) = "Zoom_Minus" Then PictureBox17.Image = b
+                If Trim(Fields(1)) = "Zoom_Plus" Then PictureBox9.Image = b
+                If Trim(Fields(1)) = "Zoom_Plus" Then PictureBox18.Image = b
+                If Trim(Fields(1)) = "Zoom_Minus" Then PictureBox10.Image = b
+                If Trim(Fields(1)) = "Zoom_Minus" Then PictureBox17.Image = b
 
-                If Trim(Lines(1)) = "MAIN_SCREEN_MUTE" Then PictureBox6.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_MUTE" Then PictureBox27.Image = b
-                If Trim(Lines(1)) = "SCREEN_MAP_TITLE" Then PictureBox5.Image = b
-                If Trim(Lines(1)) = "SCREEN_MAP_TITLE" Then PictureBox28.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_MUTE" Then PictureBox6.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_MUTE" Then PictureBox27.Image = b
+                If Trim(Fields(1)) = "SCREEN_MAP_TITLE" Then PictureBox5.Image = b
+                If Trim(Fields(1)) = "SCREEN_MAP_TITLE" Then PictureBox28.Image = b
 
-                If Trim(Lines(1)) = "MAIN_SCREEN_HOME" Then PictureBox3.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_HOME" Then PictureBox30.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_MENU" Then PictureBox4.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_MENU" Then PictureBox29.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_HOME" Then PictureBox3.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_HOME" Then PictureBox30.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_MENU" Then PictureBox4.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_MENU" Then PictureBox29.Image = b
 
-                If Trim(Lines(1)) = "MAIN_SCREEN_DATA_LEFT" Then PictureBox11.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_DATA_LEFT" Then PictureBox24.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_DATA_RIGHT" Then PictureBox14.Image = b
-                If Trim(Lines(1)) = "MAIN_SCREEN_DATA_RIGHT" Then PictureBox21.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_DATA_LEFT" Then PictureBox11.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_DATA_LEFT" Then PictureBox24.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_DATA_RIGHT" Then PictureBox14.Image = b
+                If Trim(Fields(1)) = "MAIN_SCREEN_DATA_RIGHT" Then PictureBox21.Image = b
 
-                If Trim(Lines(1)) = "GPS_Green" Then PictureBox7.Image = b
-                If Trim(Lines(1)) = "GPS_Green" Then PictureBox26.Image = b
-                If Trim(Lines(1)) = "MAINSCREEN_BATTERY_BTN_01" Then PictureBox8.Image = b
-                If Trim(Lines(1)) = "MAINSCREEN_BATTERY_BTN_01" Then PictureBox25.Image = b
+                If Trim(Fields(1)) = "GPS_Green" Then PictureBox7.Image = b
+                If Trim(Fields(1)) = "GPS_Green" Then PictureBox26.Image = b
+                If Trim(Fields(1)) = "MAINSCREEN_BATTERY_BTN_01" Then PictureBox8.Image = b
+                If Trim(Fields(1)) = "MAINSCREEN_BATTERY_BTN_01" Then PictureBox25.Image = b
 
-                If Trim(Lines(1)) = "MAINSCREEN_TMC_BTN_03" Then PictureBox15.Image = b
-                If Trim(Lines(1)) = "MAINSCREEN_TMC_BTN_03" Then PictureBox20.Image = b
-                If Trim(Lines(1)) = "MAINSCREEN_SMS_BTN_01" Then PictureBox16.Image = b
-                If Trim(Lines(1)) = "MAINSCREEN_SMS_BTN_01" Then PictureBox19.Image = b
+                If Trim(Fields(1)) = "MAINSCREEN_TMC_BTN_03" Then PictureBox15.Image = b
+                If Trim(Fields(1)) = "MAINSCREEN_TMC_BTN_03" Then PictureBox20.Image = b
+                If Trim(Fields(1)) = "MAINSCREEN_SMS_BTN_01" Then PictureBox16.Image = b
+                If Trim(Fields(1)) = "MAINSCREEN_SMS_BTN_01" Then PictureBox19.Image = b
 
                 ' The sheet copy and the cut are released above and the Graphics here; b stays
                 ' alive because the preview boxes display it.
@@ -106,110 +106,110 @@ Public Class Form1
             ' pairs in Label5 and Label6.
             If InStr(item.Text, "::CT_VERT") = 1 Then
                 Application.DoEvents()
-                Lines = Split(item.Text, ",")
+                Fields = Split(item.Text, ",")
                 ' A zoom button is two boxes. The frame (12) takes the coordinates, and the symbol
                 ' (9) is only made visible here and centred over the frame after the loop.
-                If Trim(Lines(1)) = "MAINSCREEN_ZOOM_IN" Then
+                If Trim(Fields(1)) = "MAINSCREEN_ZOOM_IN" Then
                     PictureBox9.Visible = True
                     PictureBox12.Visible = True
                     ' A repeated CT line for the same name moves the box again and rebinds Tag to
                     ' the later row, so drags edit only that last row.
-                    PictureBox12.Left = Lines(5)
-                    PictureBox12.Top = Lines(6)
-                    PictureBox12.Width = Lines(7)
-                    PictureBox12.Height = Lines(8)
+                    PictureBox12.Left = Fields(5)
+                    PictureBox12.Top = Fields(6)
+                    PictureBox12.Width = Fields(7)
+                    PictureBox12.Height = Fields(8)
                     ' Tag is the 1-based row of the line just read, because the item is added
                     ' before the line is parsed; the mouse handlers subtract 1 to index the list.
                     ' A box whose CT line never appears gets no Tag, but it also stays hidden, so
                     ' it never receives a mouse event.
                     PictureBox12.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_ZOOM_OUT" Then
+                If Trim(Fields(1)) = "MAINSCREEN_ZOOM_OUT" Then
                     PictureBox10.Visible = True
                     PictureBox13.Visible = True
-                    PictureBox13.Left = Lines(5)
-                    PictureBox13.Top = Lines(6)
-                    PictureBox13.Width = Lines(7)
-                    PictureBox13.Height = Lines(8)
+                    PictureBox13.Left = Fields(5)
+                    PictureBox13.Top = Fields(6)
+                    PictureBox13.Width = Fields(7)
+                    PictureBox13.Height = Fields(8)
                     PictureBox13.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_SPEAKER" Then
-                    PictureBox6.Left = Lines(5)
-                    PictureBox6.Top = Lines(6)
-                    PictureBox6.Width = Lines(7)
-                    PictureBox6.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_SPEAKER" Then
+                    PictureBox6.Left = Fields(5)
+                    PictureBox6.Top = Fields(6)
+                    PictureBox6.Width = Fields(7)
+                    PictureBox6.Height = Fields(8)
                     PictureBox6.Visible = True
                     PictureBox6.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_STATUSBAR" Then
-                    PictureBox5.Left = Lines(5)
-                    PictureBox5.Top = Lines(6)
-                    PictureBox5.Width = Lines(7)
-                    PictureBox5.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_STATUSBAR" Then
+                    PictureBox5.Left = Fields(5)
+                    PictureBox5.Top = Fields(6)
+                    PictureBox5.Width = Fields(7)
+                    PictureBox5.Height = Fields(8)
                     PictureBox5.Visible = True
                     PictureBox5.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_EMERGENCY_BTN" Then
-                    PictureBox3.Left = Lines(5)
-                    PictureBox3.Top = Lines(6)
-                    PictureBox3.Width = Lines(7)
-                    PictureBox3.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_EMERGENCY_BTN" Then
+                    PictureBox3.Left = Fields(5)
+                    PictureBox3.Top = Fields(6)
+                    PictureBox3.Width = Fields(7)
+                    PictureBox3.Height = Fields(8)
                     PictureBox3.Visible = True
                     PictureBox3.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_PLAN_BTN" Then
-                    PictureBox4.Left = Lines(5)
-                    PictureBox4.Top = Lines(6)
-                    PictureBox4.Width = Lines(7)
-                    PictureBox4.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_PLAN_BTN" Then
+                    PictureBox4.Left = Fields(5)
+                    PictureBox4.Top = Fields(6)
+                    PictureBox4.Width = Fields(7)
+                    PictureBox4.Height = Fields(8)
                     PictureBox4.Visible = True
                     PictureBox4.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_POWER_SAT_DATA" Then
-                    PictureBox11.Left = Lines(5)
-                    PictureBox11.Top = Lines(6)
-                    PictureBox11.Width = Lines(7)
-                    PictureBox11.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_POWER_SAT_DATA" Then
+                    PictureBox11.Left = Fields(5)
+                    PictureBox11.Top = Fields(6)
+                    PictureBox11.Width = Fields(7)
+                    PictureBox11.Height = Fields(8)
                     PictureBox11.Visible = True
                     PictureBox11.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_COMPASS_BTN" Then
-                    PictureBox14.Left = Lines(5)
-                    PictureBox14.Top = Lines(6)
-                    PictureBox14.Width = Lines(7)
-                    PictureBox14.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_COMPASS_BTN" Then
+                    PictureBox14.Left = Fields(5)
+                    PictureBox14.Top = Fields(6)
+                    PictureBox14.Width = Fields(7)
+                    PictureBox14.Height = Fields(8)
                     PictureBox14.Visible = True
                     PictureBox14.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_SATELLITE_BTN" Then
-                    PictureBox7.Left = Lines(5)
-                    PictureBox7.Top = Lines(6)
-                    PictureBox7.Width = Lines(7)
-                    PictureBox7.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_SATELLITE_BTN" Then
+                    PictureBox7.Left = Fields(5)
+                    PictureBox7.Top = Fields(6)
+                    PictureBox7.Width = Fields(7)
+                    PictureBox7.Height = Fields(8)
                     PictureBox7.Visible = True
                     PictureBox7.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_POWERSTATE_BTN" Then
-                    PictureBox8.Left = Lines(5)
-                    PictureBox8.Top = Lines(6)
-                    PictureBox8.Width = Lines(7)
-                    PictureBox8.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_POWERSTATE_BTN" Then
+                    PictureBox8.Left = Fields(5)
+                    PictureBox8.Top = Fields(6)
+                    PictureBox8.Width = Fields(7)
+                    PictureBox8.Height = Fields(8)
                     PictureBox8.Visible = True
                     PictureBox8.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_TMC_BTN" Then
-                    PictureBox15.Left = Lines(5)
-                    PictureBox15.Top = Lines(6)
-                    PictureBox15.Width = Lines(7)
-                    PictureBox15.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_TMC_BTN" Then
+                    PictureBox15.Left = Fields(5)
+                    PictureBox15.Top = Fields(6)
+                    PictureBox15.Width = Fields(7)
+                    PictureBox15.Height = Fields(8)
                     PictureBox15.Visible = True
                     PictureBox15.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_SMS_BTN" Then
-                    PictureBox16.Left = Lines(5)
-                    PictureBox16.Top = Lines(6)
-                    PictureBox16.Width = Lines(7)
-                    PictureBox16.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_SMS_BTN" Then
+                    PictureBox16.Left = Fields(5)
+                    PictureBox16.Top = Fields(6)
+                    PictureBox16.Width = Fields(7)
+                    PictureBox16.Height = Fields(8)
                     PictureBox16.Visible = True
                     PictureBox16.Tag = ListView1.Items.Count
                 End If
@@ -219,102 +219,102 @@ Public Class Form1
             ' pairing as the portrait block, but a separate set of boxes bound to their own rows.
             If InStr(item.Text, "::CT_HOR") = 1 Then
                 Application.DoEvents()
-                Lines = Split(item.Text, ",")
-                If Trim(Lines(1)) = "MAINSCREEN_ZOOM_IN" Then
+                Fields = Split(item.Text, ",")
+                If Trim(Fields(1)) = "MAINSCREEN_ZOOM_IN" Then
                     PictureBox18.Visible = True
                     PictureBox23.Visible = True
-                    PictureBox23.Left = Lines(5)
-                    PictureBox23.Top = Lines(6)
-                    PictureBox23.Width = Lines(7)
-                    PictureBox23.Height = Lines(8)
+                    PictureBox23.Left = Fields(5)
+                    PictureBox23.Top = Fields(6)
+                    PictureBox23.Width = Fields(7)
+                    PictureBox23.Height = Fields(8)
                     PictureBox23.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_ZOOM_OUT" Then
+                If Trim(Fields(1)) = "MAINSCREEN_ZOOM_OUT" Then
                     PictureBox17.Visible = True
                     PictureBox22.Visible = True
-                    PictureBox22.Left = Lines(5)
-                    PictureBox22.Top = Lines(6)
-                    PictureBox22.Width = Lines(7)
-                    PictureBox22.Height = Lines(8)
+                    PictureBox22.Left = Fields(5)
+                    PictureBox22.Top = Fields(6)
+                    PictureBox22.Width = Fields(7)
+                    PictureBox22.Height = Fields(8)
                     PictureBox22.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_SPEAKER" Then
-                    PictureBox27.Left = Lines(5)
-                    PictureBox27.Top = Lines(6)
-                    PictureBox27.Width = Lines(7)
-                    PictureBox27.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_SPEAKER" Then
+                    PictureBox27.Left = Fields(5)
+                    PictureBox27.Top = Fields(6)
+                    PictureBox27.Width = Fields(7)
+                    PictureBox27.Height = Fields(8)
                     PictureBox27.Visible = True
                     PictureBox27.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_STATUSBAR" Then
-                    PictureBox28.Left = Lines(5)
-                    PictureBox28.Top = Lines(6)
-                    PictureBox28.Width = Lines(7)
-                    PictureBox28.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_STATUSBAR" Then
+                    PictureBox28.Left = Fields(5)
+                    PictureBox28.Top = Fields(6)
+                    PictureBox28.Width = Fields(7)
+                    PictureBox28.Height = Fields(8)
                     PictureBox28.Visible = True
                     PictureBox28.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_EMERGENCY_BTN" Then
-                    PictureBox30.Left = Lines(5)
-                    PictureBox30.Top = Lines(6)
-                    PictureBox30.Width = Lines(7)
-                    PictureBox30.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_EMERGENCY_BTN" Then
+                    PictureBox30.Left = Fields(5)
+                    PictureBox30.Top = Fields(6)
+                    PictureBox30.Width = Fields(7)
+                    PictureBox30.Height = Fields(8)
                     PictureBox30.Visible = True
                     PictureBox30.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_PLAN_BTN" Then
-                    PictureBox29.Left = Lines(5)
-                    PictureBox29.Top = Lines(6)
-                    PictureBox29.Width = Lines(7)
-                    PictureBox29.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_PLAN_BTN" Then
+                    PictureBox29.Left = Fields(5)
+                    PictureBox29.Top = Fields(6)
+                    PictureBox29.Width = Fields(7)
+                    PictureBox29.Height = Fields(8)
                     PictureBox29.Visible = True
                     PictureBox29.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_POWER_SAT_DATA" Then
-                    PictureBox24.Left = Lines(5)
-                    PictureBox24.Top = Lines(6)
-                    PictureBox24.Width = Lines(7)
-                    PictureBox24.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_POWER_SAT_DATA" Then
+                    PictureBox24.Left = Fields(5)
+                    PictureBox24.Top = Fields(6)
+                    PictureBox24.Width = Fields(7)
+                    PictureBox24.Height = Fields(8)
                     PictureBox24.Visible = True
                     PictureBox24.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_COMPASS_BTN" Then
-                    PictureBox21.Left = Lines(5)
-                    PictureBox21.Top = Lines(6)
-                    PictureBox21.Width = Lines(7)
-                    PictureBox21.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_COMPASS_BTN" Then
+                    PictureBox21.Left = Fields(5)
+                    PictureBox21.Top = Fields(6)
+                    PictureBox21.Width = Fields(7)
+                    PictureBox21.Height = Fields(8)
                     PictureBox21.Visible = True
                     PictureBox21.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_SATELLITE_BTN" Then
-                    PictureBox26.Left = Lines(5)
-                    PictureBox26.Top = Lines(6)
-                    PictureBox26.Width = Lines(7)
-                    PictureBox26.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_SATELLITE_BTN" Then
+                    PictureBox26.Left = Fields(5)
+                    PictureBox26.Top = Fields(6)
+                    PictureBox26.Width = Fields(7)
+                    PictureBox26.Height = Fields(8)
                     PictureBox26.Visible = True
                     PictureBox26.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_POWERSTATE_BTN" Then
-                    PictureBox25.Left = Lines(5)
-                    PictureBox25.Top = Lines(6)
-                    PictureBox25.Width = Lines(7)
-                    PictureBox25.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_POWERSTATE_BTN" Then
+                    PictureBox25.Left = Fields(5)
+                    PictureBox25.Top = Fields(6)
+                    PictureBox25.Width = Fields(7)
+                    PictureBox25.Height = Fields(8)
                     PictureBox25.Visible = True
                     PictureBox25.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_TMC_BTN" Then
-                    PictureBox20.Left = Lines(5)
-                    PictureBox20.Top = Lines(6)
-                    PictureBox20.Width = Lines(7)
-                    PictureBox20.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_TMC_BTN" Then
+                    PictureBox20.Left = Fields(5)
+                    PictureBox20.Top = Fields(6)
+                    PictureBox20.Width = Fields(7)
+                    PictureBox20.Height = Fields(8)
                     PictureBox20.Visible = True
                     PictureBox20.Tag = ListView1.Items.Count
                 End If
-                If Trim(Lines(1)) = "MAINSCREEN_SMS_BTN" Then
-                    PictureBox19.Left = Lines(5)
-                    PictureBox19.Top = Lines(6)
-                    PictureBox19.Width = Lines(7)
-                    PictureBox19.Height = Lines(8)
+                If Trim(Fields(1)) = "MAINSCREEN_SMS_BTN" Then
+                    PictureBox19.Left = Fields(5)
+                    PictureBox19.Top = Fields(6)
+                    PictureBox19.Width = Fields(7)
+                    PictureBox19.Height = Fields(8)
                     PictureBox19.Visible = True
                     PictureBox19.Tag = ListView1.Items.Count
                 End If
@@ -408,12 +408,12 @@ Public Class Form1
         NumericUpDown2.Value = sender.Top
         NumericUpDown3.Value = sender.Width
         NumericUpDown4.Value = sender.Height
-        Dim Lines() As String
-        Lines = Split(ListView1.Items(sender.Tag - 1).Text, ",")
+        Dim Fields() As String
+        Fields = Split(ListView1.Items(sender.Tag - 1).Text, ",")
         ' Fields 5 to 8 are replaced with the box's left, top, width and height, and fields 0 to 4
         ' and 9 to 13 are copied unchanged. The line must have at least 14 fields or the indexing
         ' throws. Any field after index 13 is dropped from the rewritten line.
-        ListView1.Items(sender.Tag - 1).Text = Lines(0) & "," & Lines(1) & "," & Lines(2) & "," & Lines(3) & "," & Lines(4) & "," & NumericUpDown1.Value & "," & NumericUpDown2.Value & "," & NumericUpDown3.Value & "," & NumericUpDown4.Value & "," & Lines(9) & "," & Lines(10) & "," & Lines(11) & "," & Lines(12) & "," & Lines(13)
+        ListView1.Items(sender.Tag - 1).Text = Fields(0) & "," & Fields(1) & "," & Fields(2) & "," & Fields(3) & "," & Fields(4) & "," & NumericUpDown1.Value & "," & NumericUpDown2.Value & "," & NumericUpDown3.Value & "," & NumericUpDown4.Value & "," & Fields(9) & "," & Fields(10) & "," & Fields(11) & "," & Fields(12) & "," & Fields(13)
         TextBox1.Text = ListView1.Items(sender.Tag - 1).Text
     End Sub
 
